@@ -1,0 +1,3 @@
+Public Class PlaceholderClass
+
+End Class
